@@ -123,8 +123,8 @@ L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Then GoTo L0
         Rubrique = "Mots choisis au hasard"
         Check1.Visible = False : Check2.Visible = False : Check3.Visible = False : Check5.Visible = False : Check6.Visible = False : Check7.Visible = False
 
-' This gives a whole number from 1 to 30, as in the other themes.
-L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Then GoTo L0
+' This gives a whole number from 1 to 30, as in the other themes; 22 has no word here, so it draws again.
+L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Or Nb = 22 Then GoTo L0
 
         If Nb = 1 Then motchoisi = "ANTICONSTITUTIONNELLEMENT"
         If Nb = 2 Then motchoisi = "CHARIVARI"
@@ -218,8 +218,8 @@ L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Then GoTo L0
         Rubrique = "Noms de métiers"
         Check1.Visible = False : Check2.Visible = False : Check3.Visible = False : Check4.Visible = False : Check6.Visible = False : Check7.Visible = False
 
-' This gives a whole number from 1 to 30, as in the other themes.
-L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Then GoTo L0
+' This gives a whole number from 1 to 30, as in the other themes; 22 has no word here, so it draws again.
+L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Or Nb = 22 Then GoTo L0
 
         If Nb = 1 Then motchoisi = "ARCHITECTE"
         If Nb = 2 Then motchoisi = "AMBASSADEUR"
@@ -311,8 +311,8 @@ L0:     Randomize() : Nb = Int(30 * Rnd() + 1) : If Nb > 30 Then GoTo L0
         choix = 6
         Rubrique = "Pays du Monde"
         Check1.Visible = False : Check2.Visible = False : Check3.Visible = False : Check4.Visible = False : Check5.Visible = False : Check7.Visible = False
-' This list is longer, so the multiplier is 33 and Nb ranges from 1 to 33.
-L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Then GoTo L0
+' This list is longer, so the multiplier is 33 and Nb ranges from 1 to 33; 22 has no word, so it draws again.
+L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo L0
 
         If Nb = 1 Then motchoisi = "AFGHANISTAN"
         If Nb = 2 Then motchoisi = "ALBANIE"

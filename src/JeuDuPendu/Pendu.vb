@@ -56,7 +56,7 @@ Partial Friend Class Pendu
         ''' as ANSI text. That matches the PlaySoundA entry point, but a file path with characters
         ''' outside the system code page will not be found.
         ''' </summary>
-        Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
+        Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (<MarshalAs(UnmanagedType.LPStr)> ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
 
         ''' <summary>
         ''' Windows Forms needs a single-threaded apartment for COM-based features such as the
@@ -66,7 +66,7 @@ Partial Friend Class Pendu
         Public Shared Sub Main()
             ' Application.Run returns once the default Pendu instance closes, which ends the
             ' program.
-            System.Windows.Forms.Application.Run(My.Forms.Pendu)
+            System.Windows.Forms.Application.Run(My.Forms.JeuDuPendu_Pendu)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()> _

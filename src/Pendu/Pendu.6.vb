@@ -3,10 +3,6 @@ Partial Friend Class Pendu
 	Inherits System.Windows.Forms.Form
 #Region "déclarations"
 	
-	''' <summary>
-	''' PlaySoundA is the ANSI entry point, so the file names are marshalled as ANSI strings.
-	''' </summary>
-	Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
 #End Region
 #Region "Windows Form Designer generated code "
 #End Region

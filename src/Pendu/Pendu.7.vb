@@ -2,12 +2,6 @@ Namespace Pendu
 Partial Class Pendu
 	Inherits System.Windows.Forms.Form
 	
-    ''' <summary>
-    ''' PlaySoundA is the ANSI entry point, so the file name is passed as an ANSI string. The return
-    ''' value is never read, so a missing .wav file goes unnoticed.
-    ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
-
 #Region "Vérification des lettres" 'Sert à vérifier la présence des lettres dans le mot à trouver et déclarer victoire le cas échéant.
 
 	''' <summary>

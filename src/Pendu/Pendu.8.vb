@@ -3,12 +3,6 @@ Partial Class Pendu
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' The Declare defaults to ANSI marshaling, which matches the PlaySoundA entry point. Sound
-	''' file names are resolved against the current directory.
-	''' </summary>
-	Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
-
-	''' <summary>
 	''' Handles one guess of T. It reveals the letter, charges a joker on a miss, updates the
 	''' picture and text, and then checks for a win or a loss.
 	''' </summary>
