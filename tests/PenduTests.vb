@@ -190,8 +190,11 @@ Public Class PenduTests
         Assert.False(Jeu.ee.Visible Or Jeu.ll.Visible)
         Assert.StartsWith("Paul, je suis content de pouvoir continuer", Jeu.Accueil.Text)
 
+        Proposer("ELLE")
+        Taper(Jeu.LettreE, Jeu.L)
         Suite(DialogResult.No)
         Assert.True(Jeu.IsDisposed)
+        Assert.True(Jeu.SF.Visible)
     End Sub
 
     <Fact>

@@ -172,9 +172,9 @@ Partial Class Pendu
 
 
     ''' <summary>
-    ''' Asks whether to play again, then resets the form to the theme-choice state: seven jokers,
-    ''' gallows picture 0.bmp, every letter button and marker hidden, and Check1 to Check7 shown
-    ''' unchecked.
+    ''' Asks whether to play again. No closes the game; Yes resets the form to the theme-choice
+    ''' state: seven jokers, gallows picture 0.bmp, every letter button and marker hidden, and
+    ''' Check1 to Check7 shown unchecked.
     ''' </summary>
     Private Sub SF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SF.Click
 
@@ -186,13 +186,13 @@ Partial Class Pendu
 
         reponse = MsgBox(MsgFinal, style, titre)
 
-        ' Yes has no branch of its own; the reset below runs after either answer.
+        ' Yes has no branch of its own; the reset below runs only after it.
         If reponse = MsgBoxResult.Yes Then
 
         Else
 
-            ' Close does not return from this handler, so the lines below still run after it.
             Me.Close()
+            Exit Sub
 
         End If
 

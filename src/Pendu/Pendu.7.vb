@@ -502,8 +502,9 @@ Partial Class Pendu
 #Region "Bonus sonore et réinitialisation d'une partie"
 
 	''' <summary>
-	''' Asks whether to play again, then puts the form back into theme selection. Jokers go back to
-	''' 7, the gallows picture is cleared, and every guess button and used-letter label is hidden.
+	''' Asks whether to play again. No closes the game; Yes puts the form back into theme selection.
+	''' Jokers go back to 7, the gallows picture is cleared, and every guess button and used-letter
+	''' label is hidden.
 	''' </summary>
 	Private Sub SF_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SF.Click
 		MsgFinal = joueur & ", veux-tu rejouer?"
@@ -513,6 +514,7 @@ Partial Class Pendu
 		If reponse = MsgBoxResult.Yes Then
 		Else
 			Close()
+			Exit Sub
 		End If
 		' Passing a null name stops any sound still playing, including the looping applause
 		' started on a win.
