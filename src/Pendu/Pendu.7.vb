@@ -710,6 +710,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
+			aff.Text = motchoisi
 			PlaySound("Echec.wav", 0, &H20001)
 		Else
 			Exit Sub

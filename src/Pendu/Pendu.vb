@@ -134,7 +134,7 @@ Partial Class Pendu
     ''' hModule is read only when SND_RESOURCE is set; otherwise pass 0. The result is nonzero when
     ''' the sound played.
     ''' </summary>
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
+    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (<MarshalAs(UnmanagedType.LPStr)> ByVal lpszSoundName As String, ByVal hModule As Integer, ByVal uFlags As Integer) As Integer
 #End Region
 
 End Class
