@@ -36,6 +36,7 @@ Partial Class Pendu
         ' The picture index is 7 minus nbe. For example, after two misses nbe is 5 and 2.bmp is
         ' shown. The files are read from the current directory, and FromFile throws if one is
         ' missing.
+        Ecran.Image.Dispose()
         If nbe = 7 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
@@ -74,6 +75,7 @@ Partial Class Pendu
         ' from the last guess. Every position must match, including hyphens, spaces and
         ' apostrophes.
         If motvide = motchoisi Then 'si toutes les lettres sont trouvées
+            Ecran.Image.Dispose()
             Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -159,6 +161,7 @@ suite:
             nbe = nbe - 1 'si la lettre choisit n'est pas dans le mot, le nombre d'essai diminue
         End If
         Label2.Text = Str$(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
@@ -193,6 +196,7 @@ suite:
         End If
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str$(nbe) & msge
         If motvide = motchoisi Then 'si toutes les lettres sont trouvées
+            Ecran.Image.Dispose()
             Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -263,6 +267,7 @@ suite:
             nbe = nbe - 1 'si la lettre choisit n'est pas dans le mot, le nombre d'essai diminue
         End If
         Label2.Text = Str$(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
@@ -297,6 +302,7 @@ suite:
         End If
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str$(nbe) & msge
         If motvide = motchoisi Then 'si toutes les lettres sont trouvées
+            Ecran.Image.Dispose()
             Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -367,6 +373,7 @@ suite:
             nbe = nbe - 1 'si la lettre choisit n'est pas dans le mot, le nombre d'essai diminue
         End If
         Label2.Text = Str$(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
@@ -401,6 +408,7 @@ suite:
         End If
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str$(nbe) & msge
         If motvide = motchoisi Then 'si toutes les lettres sont trouvées
+            Ecran.Image.Dispose()
             Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True

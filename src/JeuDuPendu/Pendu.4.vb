@@ -454,6 +454,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
 
         'Affichage à l'écran de l'image présentant un pendu avec la tête de moins en moins complèrte...:
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
         If nbe = "6" Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
         If nbe = "5" Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
@@ -469,6 +470,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
         ' A win needs a hit and a loss needs a miss, so the same click can never be both.
         If motvide = motchoisi Then 'Si le mot à trouver (motvide) a été trouvé
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True : Label5.Visible = True 'Afficher le bouton "Rejouer" ainsi que le mode "Solution"
@@ -556,6 +558,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
 
         'Affichage à l'écran de l'image présentant un pendu avec la tête de moins en moins complèrte...:
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
         If nbe = "6" Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
         If nbe = "5" Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
@@ -571,6 +574,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
         ' click.
         If motvide = motchoisi Then 'Si le mot à trouver (motvide) a été trouvé
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp") '(Affichage à l'écran d'une image symbolisant la victoire) 
             SF.Visible = True : Label5.Visible = True 'Apparence du bouton "Recommencer" + affichage des solutions
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"

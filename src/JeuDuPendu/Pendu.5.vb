@@ -43,8 +43,8 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         ' The picture index is 7 minus the jokers left: 7 jokers shows 0.bmp, 3 shows 4.bmp and 0
-        ' shows 7.bmp. Outside 0 to 7 no branch matches, and both the picture and msge keep their
-        ' previous values.
+        ' shows 7.bmp. Outside 0 to 7 no branch matches, and msge keeps its previous value.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             ' Image.FromFile resolves the file name against the current working directory and
             ' throws if the file is not there.
@@ -92,6 +92,7 @@ Partial Class Pendu
         If motvide = motchoisi Then
 
             ' Replaces the hangman picture chosen just above.
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -189,6 +190,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -227,6 +229,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -315,6 +318,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -353,6 +357,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -441,6 +446,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -479,6 +485,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -567,6 +574,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -605,6 +613,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -693,6 +702,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -731,6 +741,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True
@@ -819,6 +830,7 @@ Partial Class Pendu
         If bc = 0 Then nbe = nbe - 1
         Label2.Text = Str(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -857,6 +869,7 @@ Partial Class Pendu
 
         If motvide = motchoisi Then
 
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
 
             SF.Visible = True

@@ -33,6 +33,7 @@ Partial Class Pendu
         ' nbe: 7 jokers show 0.bmp, 4 show 3.bmp and 0 show 7.bmp. The files are loaded from a
         ' relative path, resolved against the current working directory, and Image.FromFile throws
         ' if one is missing.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -93,6 +94,7 @@ Partial Class Pendu
 
         Else
             ' aff already shows the full word here, because motvide equals motchoisi.
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -154,6 +156,7 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         ' Same picture mapping: 5 jokers left show 2.bmp.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -205,6 +208,7 @@ Partial Class Pendu
             PlaySound("Echec.wav", 0, 131073)
 
         Else
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -265,6 +269,7 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         ' Same mapping of jokers to pictures: 3 jokers left show 4.bmp.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -315,6 +320,7 @@ Partial Class Pendu
             PlaySound("Echec.wav", 0, 131073)
 
         Else
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -456,6 +462,7 @@ jointure:
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -501,6 +508,7 @@ jointure:
             PlaySound("Echec.wav", 0, 131073)
 
         Else
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -558,6 +566,7 @@ jointure:
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -604,6 +613,7 @@ jointure:
             PlaySound("Echec.wav", 0, 131073)
 
         Else
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -661,6 +671,7 @@ jointure:
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -706,6 +717,7 @@ jointure:
             PlaySound("Echec.wav", 0, 131073)
 
         Else
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True

@@ -46,7 +46,8 @@ Partial Class Pendu
 
         ' nbe is compared to strings through implicit conversion. The picture index is 7 minus the
         ' jokers left: 7 gives 0.bmp, 5 gives 2.bmp, 0 gives 7.bmp. A value outside 0 to 7 matches
-        ' no branch and keeps the previous picture and msge.
+        ' no branch and keeps the previous msge.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             ' The file name is relative to the current working directory; Image.FromFile throws
             ' FileNotFoundException if it is absent.
@@ -120,6 +121,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -205,6 +207,7 @@ Partial Class Pendu
         nbe = 7
 
         ' 0.bmp is the picture for seven jokers, matching the reset of nbe just above.
+        Ecran.Image.Dispose()
         Ecran.Image = Image.FromFile("0.bmp")
 
         'Remise à 0
@@ -347,6 +350,7 @@ Partial Class Pendu
 
         Label2.Text = Str$(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -413,6 +417,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -496,6 +501,7 @@ Partial Class Pendu
         Label2.Text = Str$(nbe)
 
         ' Picture index is 7 minus nbe; for example, 3 jokers left gives 4.bmp.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -559,6 +565,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -637,6 +644,7 @@ Partial Class Pendu
 
         Label2.Text = Str$(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -700,6 +708,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -778,6 +787,7 @@ Partial Class Pendu
 
         Label2.Text = Str$(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -841,6 +851,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -918,6 +929,7 @@ Partial Class Pendu
 
         Label2.Text = Str$(nbe)
 
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -981,6 +993,7 @@ Partial Class Pendu
         Else
 
             'Affichage graphique de victoire
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True

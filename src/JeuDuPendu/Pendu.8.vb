@@ -37,6 +37,7 @@ Partial Class Pendu
         ' nbe is Short, so comparing it with "7" converts the string to a number. The picture
         ' index is 7 minus nbe: with 4 jokers left, 3.bmp is shown. The files are looked up
         ' relative to the current directory.
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -85,6 +86,7 @@ Partial Class Pendu
         ' The win test comes before the loss test. A correct letter never lowers nbe, so a
         ' completed word cannot also count as a loss.
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -163,6 +165,7 @@ Partial Class Pendu
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -206,6 +209,7 @@ Partial Class Pendu
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -276,6 +280,7 @@ Partial Class Pendu
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -319,6 +324,7 @@ Partial Class Pendu
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -389,6 +395,7 @@ Partial Class Pendu
             nbe = nbe - 1
         End If
         Label2.Text = Str(nbe)
+        Ecran.Image.Dispose()
         If nbe = "7" Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
@@ -432,6 +439,7 @@ Partial Class Pendu
         Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True

@@ -46,6 +46,7 @@ Partial Friend Class Pendu
 		' The drawing index is 7 minus the jokers left. With 7 jokers the drawing is 0.bmp, with 5
 		' it is 2.bmp, and with 0 it is 7.bmp. Image files load from the current directory, and
 		' FromFile throws if a file is missing.
+		Ecran.Image.Dispose()
 		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -94,6 +95,7 @@ Partial Friend Class Pendu
 		' The win check runs before the loss check, and it compares the whole string. Every masked
 		' character must be revealed to win, including a hyphen or an apostrophe.
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -175,6 +177,7 @@ Partial Friend Class Pendu
 		
 		' nbe is a Short, compared here with a string literal. VB converts the string to a number,
 		' so this behaves like the numeric tests in A_Click.
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -218,6 +221,7 @@ Partial Friend Class Pendu
 		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -289,6 +293,7 @@ Partial Friend Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -332,6 +337,7 @@ Partial Friend Class Pendu
 		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -403,6 +409,7 @@ Partial Friend Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -446,6 +453,7 @@ Partial Friend Class Pendu
 		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True

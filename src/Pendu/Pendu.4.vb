@@ -659,6 +659,7 @@ L0: Randomize()
 		
 		' The picture number is 7 minus nbe: with 5 jokers left, "2.bmp" is shown. The file names
 		' are relative to the current directory, and FromFile throws if a file is missing.
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -700,6 +701,7 @@ L0: Randomize()
 		' never costs the last joker.
 		If motvide = motchoisi Then
 			
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			
 			SF.Visible = True

@@ -28,6 +28,7 @@ Partial Class Pendu
 		Label2.Text = Str(nbe)
 		' The picture number is 7 minus the jokers left: with 5 left, 2.bmp is shown. The files
 		' are loaded by relative path, so a missing file throws here.
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -64,6 +65,7 @@ Partial Class Pendu
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		' Win is tested before loss. Since a hit never lowers nbe, a loss can only follow a miss.
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -191,6 +193,7 @@ Partial Class Pendu
 			nbe -= 1
 		End If
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -225,6 +228,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -292,6 +296,7 @@ Partial Class Pendu
 			nbe -= 1
 		End If
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -326,6 +331,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -393,6 +399,7 @@ Partial Class Pendu
 			nbe -= 1
 		End If
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -427,6 +434,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -494,6 +502,7 @@ Partial Class Pendu
 			nbe -= 1
 		End If
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -528,6 +537,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -595,6 +605,7 @@ Partial Class Pendu
 			nbe -= 1
 		End If
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -629,6 +640,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True

@@ -135,6 +135,7 @@ Suite:
 		' nbe is a Short compared with a String, which relies on implicit conversion. The picture
 		' index is 7 minus nbe, so 4 jokers left shows "3.bmp". FromFile resolves the name against
 		' the current directory and throws if the file is missing.
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -184,6 +185,7 @@ Suite:
 		If nbe = 0 Then GoTo defaite Else : Exit Sub
 		
 vic: 
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 		SF.Visible = True
 		Label5.Visible = True
@@ -264,6 +266,7 @@ Suite:
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -310,6 +313,7 @@ Suite:
 		If nbe = 0 Then GoTo defaite Else : Exit Sub
 		
 vic: 
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 		SF.Visible = True
 		Label5.Visible = True
@@ -377,6 +381,7 @@ Suite:
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -423,6 +428,7 @@ Suite:
 		If nbe = 0 Then GoTo defaite Else : Exit Sub
 		
 vic: 
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 		SF.Visible = True
 		Label5.Visible = True
@@ -490,6 +496,7 @@ Suite:
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -536,6 +543,7 @@ Suite:
 		If nbe = 0 Then GoTo defaite Else : Exit Sub
 		
 vic: 
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 		SF.Visible = True
 		Label5.Visible = True
@@ -603,6 +611,7 @@ Suite:
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -649,6 +658,7 @@ Suite:
 		If nbe = 0 Then GoTo defaite Else : Exit Sub
 		
 vic: 
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Image.FromFile("victoire.bmp")
 		SF.Visible = True
 		Label5.Visible = True

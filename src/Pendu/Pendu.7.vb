@@ -38,6 +38,7 @@ Partial Class Pendu
 		
 		' The Short is compared numerically with the string literal. The picture number is 7 -
 		' nbe, so 5 jokers left shows "2.bmp" and 0 left shows "7.bmp".
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
@@ -84,6 +85,7 @@ Partial Class Pendu
 		
 		' The win test comes first, so a finished word is always reported as a win.
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -166,6 +168,7 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
@@ -210,6 +213,7 @@ Partial Class Pendu
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -284,6 +288,7 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
@@ -328,6 +333,7 @@ Partial Class Pendu
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -402,6 +408,7 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
@@ -446,6 +453,7 @@ Partial Class Pendu
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
@@ -523,6 +531,7 @@ Partial Class Pendu
 		' guess.
 		nbe = 7
 		' "0.bmp" is the picture for a full set of 7 jokers.
+		Ecran.Image.Dispose()
 		Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 		SF.Visible = False
 		aff.Visible = False
@@ -653,6 +662,7 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
@@ -697,6 +707,7 @@ Partial Class Pendu
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
+			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True

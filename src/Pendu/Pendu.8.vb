@@ -26,8 +26,9 @@ Partial Class Pendu
 		' Str puts a leading space in front of a non-negative number, so 5 shows as " 5".
 		Label2.Text = Str(nbe)
 		' Without Option Strict, the string is converted for a numeric comparison. The picture
-		' index is 7 minus nbe, so nbe 5 loads "2.bmp". Outside 0 to 7 no branch matches, and both
-		' the picture and msge keep their previous values.
+		' index is 7 minus nbe, so nbe 5 loads "2.bmp". Outside 0 to 7 no branch matches, and msge
+		' keeps its previous value.
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			' Image.FromFile resolves the name against the working directory and throws if the
 			' file is missing.
@@ -68,6 +69,7 @@ Partial Class Pendu
         ' The win test comes before the loss test. A winning guess is always a hit, so nbe is
         ' unchanged and cannot just have reached 0.
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -146,6 +148,7 @@ Partial Class Pendu
 		tir.Visible = True
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -180,6 +183,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -246,6 +250,7 @@ Partial Class Pendu
 		uu.Visible = True
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -280,6 +285,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -346,6 +352,7 @@ Partial Class Pendu
 		vv.Visible = True
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -380,6 +387,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -446,6 +454,7 @@ Partial Class Pendu
 		ww.Visible = True
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -480,6 +489,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
@@ -547,6 +557,7 @@ Partial Class Pendu
 		xx.Visible = True
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
+		Ecran.Image.Dispose()
 		If nbe = "7" Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
@@ -581,6 +592,7 @@ Partial Class Pendu
 		End If
 		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
+            Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
