@@ -81,12 +81,9 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Dim pl As String
-            pl = "Bravo.wav"
-            ' The flags are SND_FILENAME (&H20000), SND_ASYNC (1) and SND_LOOP (8). The victory
-            ' sound starts without blocking the form and keeps repeating until another PlaySound
-            ' call replaces it.
-            PlaySound(pl, 0, &H20009)
+            ' The victory sound starts without blocking the form and keeps repeating until another
+            ' PlaySound call replaces it.
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -97,11 +94,8 @@ Partial Class Pendu
                 Label3.Text = "Jeu terminé !"
                 ' On a loss, the full word replaces the question marks.
                 aff.Text = motchoisi
-                Dim bre As String
-                bre = "Echec.wav"
-                ' &H20001 is SND_FILENAME plus SND_ASYNC with no loop flag, so the failure sound
-                ' plays once.
-                PlaySound(bre, 0, &H20001)
+                ' With no SND_LOOP, the failure sound plays once.
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 ' While the game goes on, this jump skips the block below, which hides the whole
                 ' keyboard. The keyboard is hidden only once the game is won or lost.
@@ -202,9 +196,7 @@ suite:
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Dim cl As String
-            cl = "Bravo.wav"
-            PlaySound(cl, 0, &H20009)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -214,9 +206,7 @@ suite:
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Dim sep As String
-                sep = "Echec.wav"
-                PlaySound(sep, 0, &H20001)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 GoTo suite
             End If
@@ -308,9 +298,7 @@ suite:
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Dim bu As String
-            bu = "Bravo.wav"
-            PlaySound(bu, 0, &H20009)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -320,9 +308,7 @@ suite:
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Dim mb As String
-                mb = "Echec.wav"
-                PlaySound(mb, 0, &H20001)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 GoTo suite
             End If
@@ -414,9 +400,7 @@ suite:
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Dim ge As String
-            ge = "Bravo.wav"
-            PlaySound(ge, 0, &H20009)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -426,9 +410,7 @@ suite:
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Dim se As String
-                se = "Echec.wav"
-                PlaySound(se, 0, &H20001)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 GoTo suite
             End If

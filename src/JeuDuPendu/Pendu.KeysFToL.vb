@@ -101,7 +101,7 @@ Partial Class Pendu
             ' Overwrites the jokers message written just above.
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             ' Setting Visible shows SuccesFinal without waiting for it to close, so this handler
             ' carries on and hides the letter buttons below.
@@ -118,7 +118,7 @@ Partial Class Pendu
             ' Shows the full word in place of the partly filled motvide displayed above.
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -237,7 +237,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -251,7 +251,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -365,7 +365,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -379,7 +379,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -493,7 +493,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -507,7 +507,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -621,7 +621,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -635,7 +635,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -749,7 +749,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -763,7 +763,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else
@@ -877,7 +877,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -891,7 +891,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
 
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
 
         Else

@@ -90,7 +90,7 @@ Partial Class Pendu
             Label3.Text = "Jeu terminé !"
             ' On a loss the full word replaces the partly revealed one.
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             ' aff already shows the full word here, because motvide equals motchoisi.
@@ -100,7 +100,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If
@@ -205,7 +205,7 @@ Partial Class Pendu
             Consignes.Text = joueur + ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             Ecran.Image.Dispose()
@@ -214,7 +214,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If
@@ -317,7 +317,7 @@ Partial Class Pendu
             Consignes.Text = joueur + ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             Ecran.Image.Dispose()
@@ -326,7 +326,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If
@@ -505,7 +505,7 @@ jointure:
             Consignes.Text = joueur + ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             Ecran.Image.Dispose()
@@ -514,7 +514,7 @@ jointure:
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If
@@ -610,7 +610,7 @@ jointure:
             Consignes.Text = joueur + ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
             Label3.Text = "Jeu terminé !"
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             Ecran.Image.Dispose()
@@ -619,7 +619,7 @@ jointure:
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If
@@ -714,7 +714,7 @@ jointure:
             Label3.Text = "Jeu terminé !"
             ' The whole word is shown only on a loss. On a win aff already holds it.
             aff.Text = motchoisi
-            PlaySound("Echec.wav", 0, 131073)
+            PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 
         Else
             Ecran.Image.Dispose()
@@ -723,7 +723,7 @@ jointure:
             Label5.Visible = True
             Consignes.Text = joueur + ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, 131081)
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         End If

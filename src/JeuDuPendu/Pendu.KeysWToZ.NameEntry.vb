@@ -92,9 +92,8 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            ' &H20001 is SND_FILENAME with SND_ASYNC, and &H8 adds SND_LOOP. The win sound repeats
-            ' until another PlaySound call stops or replaces it.
-            PlaySound("Bravo.wav", 0, &H20001 Or &H8) 'demandé pour mettre en boucle
+            ' The win sound repeats until another PlaySound call stops or replaces it.
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC) 'demandé pour mettre en boucle
             ' Shows the default instance of SuccesFinal; its message is set after it appears.
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -111,7 +110,7 @@ Partial Class Pendu
                 ' On a loss the full word replaces the partial one.
                 aff.Text = motchoisi
                 ' Without SND_LOOP the loss sound plays once, asynchronously.
-                PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             End If
         End If
         ' Hiding every key ends the game, so no further letter click can change nbe or motvide.
@@ -215,7 +214,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, &H20001 Or &H8)  'demandé pour mettre en boucle
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)  'demandé pour mettre en boucle
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -227,7 +226,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             End If
         End If
         A.Visible = False
@@ -330,7 +329,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, &H20001 Or &H8)  'demandé pour mettre en boucle
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)  'demandé pour mettre en boucle
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -342,7 +341,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             End If
         End If
         A.Visible = False
@@ -445,7 +444,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            PlaySound("Bravo.wav", 0, &H20001 Or &H8)  'demandé pour mettre en boucle
+            PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)  'demandé pour mettre en boucle
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -457,7 +456,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             End If
         End If
         A.Visible = False

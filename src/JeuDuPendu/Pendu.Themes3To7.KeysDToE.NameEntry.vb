@@ -477,10 +477,9 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
 
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            ' These are Win32 PlaySound flags: &H20001 is SND_FILENAME with SND_ASYNC, and &H8 is
-            ' SND_LOOP. The victory sound therefore repeats in the background until another
-            ' PlaySound call stops it. The file is also resolved from the working directory.
-            Call PlaySound("Bravo.wav", 0, &H20001 Or &H8 Or &H1)
+            ' The victory sound repeats in the background until another PlaySound call stops it.
+            ' The file is resolved from the working directory.
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
 
@@ -497,7 +496,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
                 ' On a loss the full word replaces the mask so the player sees the answer.
                 aff.Text = motchoisi
                 ' Without SND_LOOP the failure sound plays once, asynchronously.
-                Call PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 ' The game goes on, so this returns before the keyboard is hidden.
                 Return
@@ -580,7 +579,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
             Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             ' The sound loops asynchronously until another PlaySound call stops it.
-            Call PlaySound("Bravo.wav", 0, &H20001 Or &H8 Or &H1)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Label1.Text = "Félicitations, tu t'en sors bien, " & joueur
 
@@ -592,7 +591,7 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
                 Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, &H20001 Or &H1)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 ' The game goes on, so the keyboard stays visible.
                 Return

@@ -101,7 +101,7 @@ Partial Friend Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		Else
@@ -118,7 +118,7 @@ Partial Friend Class Pendu
 			Label3.Text = "Jeu terminé !"
 			' On a loss, the full word replaces the partly revealed one.
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		End If
 		' Reached only when the game has ended, by a win or a loss. All keys are hidden so no
 		' further guess can change nbe or the drawing.
@@ -227,7 +227,7 @@ Partial Friend Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		Else
@@ -241,7 +241,7 @@ Partial Friend Class Pendu
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		End If
 		A.Visible = False
 		Z.Visible = False
@@ -343,7 +343,7 @@ Partial Friend Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		Else
@@ -357,7 +357,7 @@ Partial Friend Class Pendu
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		End If
 		A.Visible = False
 		Z.Visible = False
@@ -459,7 +459,7 @@ Partial Friend Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		Else
@@ -473,7 +473,7 @@ Partial Friend Class Pendu
 			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		End If
 		A.Visible = False
 		Z.Visible = False

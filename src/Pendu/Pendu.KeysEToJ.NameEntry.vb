@@ -71,7 +71,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -81,7 +81,7 @@ Partial Class Pendu
 			Label3.Text = "Jeu terminé !"
 			' On a loss, the full word replaces the partly filled one.
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			' The game is still running, so the remaining letter buttons stay available.
 			Exit Sub
@@ -234,7 +234,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -243,7 +243,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -337,7 +337,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -346,7 +346,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -440,7 +440,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -449,7 +449,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -543,7 +543,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -552,7 +552,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -646,7 +646,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, 131081)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then
@@ -655,7 +655,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & vbNewLine & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, 131073)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If

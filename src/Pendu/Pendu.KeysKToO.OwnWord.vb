@@ -191,10 +191,9 @@ vic:
 		Label5.Visible = True
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 		Label3.Text = "Jeu terminé !"
-		' The flags are the winmm SND_FILENAME (&H20000), SND_LOOP (&H8) and SND_ASYNC (&H1), so
-		' the victory sound repeats without blocking the form until another PlaySound call stops
+		' The victory sound repeats without blocking the form until another PlaySound call stops
 		' it.
-		Call PlaySound("Bravo.wav", 0, &H20000 + &H8 + &H1)
+		Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 		' SuccesFinal is used through its default form instance. Phrase is set after the form is
 		' made visible.
 		SuccesFinal.Visible = True
@@ -212,7 +211,7 @@ defaite:
 		aff.Text = motchoisi
 		' The defeat sound has no SND_LOOP flag, so it plays once, asynchronously, from a file
 		' name relative to the working directory.
-		Call PlaySound("Echec.wav", 0, &H20000 + &H1)
+		Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		
 ' Both end paths hide every letter button, so no further click can change nbe after the game is
 ' over. This keeps nbe from going below 0.
@@ -319,7 +318,7 @@ vic:
 		Label5.Visible = True
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 		Label3.Text = "Jeu terminé !"
-		Call PlaySound("Bravo.wav", 0, &H20000 + &H8 + &H1)
+		Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 		SuccesFinal.Visible = True
 		SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		GoTo Suite
@@ -330,7 +329,7 @@ defaite:
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 		Label3.Text = "Jeu terminé !"
 		aff.Text = motchoisi
-		Call PlaySound("Echec.wav", 0, &H20000 + &H1)
+		Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		
 Suite: 
 		A.Visible = False
@@ -434,7 +433,7 @@ vic:
 		Label5.Visible = True
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 		Label3.Text = "Jeu terminé !"
-		Call PlaySound("Bravo.wav", 0, &H20000 + &H8 + &H1)
+		Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 		SuccesFinal.Visible = True
 		SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		GoTo Suite
@@ -445,7 +444,7 @@ defaite:
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 		Label3.Text = "Jeu terminé !"
 		aff.Text = motchoisi
-		Call PlaySound("Echec.wav", 0, &H20000 + &H1)
+		Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		
 Suite: 
 		A.Visible = False
@@ -549,7 +548,7 @@ vic:
 		Label5.Visible = True
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 		Label3.Text = "Jeu terminé !"
-		Call PlaySound("Bravo.wav", 0, &H20000 + &H8 + &H1)
+		Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 		SuccesFinal.Visible = True
 		SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		GoTo Suite
@@ -560,7 +559,7 @@ defaite:
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 		Label3.Text = "Jeu terminé !"
 		aff.Text = motchoisi
-		Call PlaySound("Echec.wav", 0, &H20000 + &H1)
+		Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		
 Suite: 
 		A.Visible = False
@@ -664,7 +663,7 @@ vic:
 		Label5.Visible = True
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 		Label3.Text = "Jeu terminé !"
-		Call PlaySound("Bravo.wav", 0, &H20000 + &H8 + &H1)
+		Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 		SuccesFinal.Visible = True
 		SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		GoTo Suite
@@ -675,7 +674,7 @@ defaite:
 		Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 		Label3.Text = "Jeu terminé !"
 		aff.Text = motchoisi
-		Call PlaySound("Echec.wav", 0, &H20000 + &H1)
+		Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		
 Suite: 
 		A.Visible = False

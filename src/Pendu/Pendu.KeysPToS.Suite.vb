@@ -91,9 +91,8 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			' &H20009 is SND_FILENAME | SND_LOOP | SND_ASYNC. The applause keeps looping until a
-			' later PlaySound call stops it.
-			PlaySound("Bravo.wav", 0, &H20009)
+			' The applause keeps looping until a later PlaySound call stops it.
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then 
@@ -103,9 +102,8 @@ Partial Class Pendu
 			Label3.Text = "Jeu terminé !"
 			' On a loss the full word replaces the partly revealed one.
 			aff.Text = motchoisi
-			' &H20001 is SND_FILENAME | SND_ASYNC. The failure sound plays once, without looping,
-			' and does not block the form.
-			PlaySound("Echec.wav", 0, &H20001)
+			' The failure sound plays once, without looping, and does not block the form.
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			' The game goes on here, and only the letters already tried stay hidden.
 			Exit Sub
@@ -219,7 +217,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, &H20009)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then 
@@ -228,7 +226,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, &H20001)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -339,7 +337,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, &H20009)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then 
@@ -348,7 +346,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, &H20001)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -459,7 +457,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, &H20009)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then 
@@ -468,7 +466,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, &H20001)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If
@@ -713,7 +711,7 @@ Partial Class Pendu
 			Label5.Visible = True
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
-			PlaySound("Bravo.wav", 0, &H20009)
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
 		ElseIf nbe = 0 Then 
@@ -722,7 +720,7 @@ Partial Class Pendu
 			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
-			PlaySound("Echec.wav", 0, &H20001)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 		Else
 			Exit Sub
 		End If

@@ -75,9 +75,8 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            ' 131081 is 0x20009, which is SND_FILENAME, SND_LOOP and SND_ASYNC. Bravo.wav keeps
-            ' repeating until another PlaySound call replaces it.
-            Call PlaySound("Bravo.wav", 0, 131081)
+            ' Bravo.wav keeps repeating until another PlaySound call replaces it.
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             ' The SuccesFinal form is shown only on a win.
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -89,9 +88,8 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                ' 131073 is 0x20001, which is SND_FILENAME and SND_ASYNC. Echec.wav plays once
-                ' without blocking.
-                Call PlaySound("Echec.wav", 0, 131073)
+                ' Echec.wav plays once without blocking.
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 ' While the round is still going, the handler leaves here so the other buttons
                 ' stay usable.
@@ -189,7 +187,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Call PlaySound("Bravo.wav", 0, 131081)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -199,7 +197,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, 131073)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 Exit Sub
             End If
@@ -291,7 +289,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Call PlaySound("Bravo.wav", 0, 131081)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -301,7 +299,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, 131073)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 Exit Sub
             End If
@@ -393,7 +391,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Call PlaySound("Bravo.wav", 0, 131081)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -403,7 +401,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, 131073)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 Exit Sub
             End If
@@ -495,7 +493,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Call PlaySound("Bravo.wav", 0, 131081)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -505,7 +503,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, 131073)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 Exit Sub
             End If
@@ -598,7 +596,7 @@ Partial Class Pendu
             Label5.Visible = True
             Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
-            Call PlaySound("Bravo.wav", 0, 131081)
+            Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
             SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
         Else
@@ -608,7 +606,7 @@ Partial Class Pendu
                 Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
-                Call PlaySound("Echec.wav", 0, 131073)
+                Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
             Else
                 Exit Sub
             End If

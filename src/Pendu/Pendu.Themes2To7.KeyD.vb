@@ -631,8 +631,6 @@ L0: Randomize()
 	''' </summary>
 	Private Sub D_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles D.Click
 		
-		Dim sonos As String
-		
 		' bc counts the matches for this guess. "LIBELLULE" has no D, so bc stays 0 and a joker is
 		' lost.
 		bc = 0
@@ -710,11 +708,8 @@ L0: Randomize()
 			Label3.Text = "Jeu terminé !"
 			
 			
-			sonos = "Bravo.wav"
-			' &H20000 treats the first argument as a file name, &H8 loops the sound and &H1
-			' returns without waiting. The sound keeps repeating until another PlaySound call
-			' replaces or stops it.
-			PlaySound(sonos, 0, &H20000 Or &H8 Or &H1)
+			' The sound keeps repeating until another PlaySound call replaces or stops it.
+			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			
 			SuccesFinal.Visible = True
 			SuccesFinal.Phrase.Text = "Félicitations, tu t'en sors bien, " & joueur
@@ -728,9 +723,8 @@ L0: Randomize()
 			' On a loss the full word replaces the mask so the player sees the answer.
 			aff.Text = motchoisi
 			
-			sonos = "Echec.wav"
 			' The loop flag is not set here, so the sound plays once.
-			PlaySound(sonos, 0, &H20000 Or &H1)
+			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
 			
 		Else 
 			' The game is still running, so the keys stay visible for the next guess.
