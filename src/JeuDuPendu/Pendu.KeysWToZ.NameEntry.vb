@@ -1,4 +1,3 @@
-Imports System.Media
 Namespace JeuDuPendu
 Partial Class Pendu
     Inherits System.Windows.Forms.Form

@@ -9,8 +9,6 @@ Partial Class Pendu
 	''' redraws the gallows and checks for the end of the game.
 	''' </summary>
 	Private Sub P_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles P.Click
-		Dim msg As String
-		
 		' bc counts the hits for this guess only, so it must be cleared before the scan.
 		bc = 0
 		For ix = 1 To lmc
@@ -148,8 +146,6 @@ Partial Class Pendu
 	''' Same steps as the "P" handler, for the letter "Q".
 	''' </summary>
 	Private Sub Q_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Q.Click
-		Dim msg As String
-		
 		bc = 0
 		For ix = 1 To lmc
 			If Mid(motchoisi, ix, 1) = "Q" Then 
@@ -268,8 +264,6 @@ Partial Class Pendu
 	''' Same steps as the "P" handler, for the letter "R".
 	''' </summary>
 	Private Sub R_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles R.Click
-		Dim msg As String
-		
 		bc = 0
 		For ix = 1 To lmc
 			If Mid(motchoisi, ix, 1) = "R" Then 
@@ -388,8 +382,6 @@ Partial Class Pendu
 	''' Same steps as the "P" handler, for the letter "S".
 	''' </summary>
 	Private Sub S_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles S.Click
-		Dim msg As String
-		
 		bc = 0
 		For ix = 1 To lmc
 			If Mid(motchoisi, ix, 1) = "S" Then 
@@ -640,8 +632,6 @@ Partial Class Pendu
 	''' miss and costs a joker.
 	''' </summary>
 	Private Sub Barre_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Barre.Click
-		Dim msg As String
-		
 		bc = 0
 		For ix = 1 To lmc
 			' A space in motchoisi stays hidden in motvide until this guess is made, so a word

@@ -24,7 +24,7 @@ Partial Friend Class Pendu
 ' Randomize reseeds from the system timer. Rnd returns a value from 0 up to but not including 1,
 ' so Nb is a whole number from 1 to 27.
 L0: Randomize()
-		Nb = Int((((27 * Rnd()) + 1)))
+		Nb = Int((27 * Rnd()) + 1)
 		
 		If Nb > 27 Then GoTo L0
 		
@@ -145,7 +145,7 @@ L0: Randomize()
 		Check7.Visible = False
 		
 L0: Randomize()
-		Nb = Int((((30 * Rnd()) + 1)))
+		Nb = Int((30 * Rnd()) + 1)
 		
 		If Nb > 30 Then GoTo L0
 		
@@ -259,7 +259,7 @@ L0: Randomize()
 		Check7.Visible = False
 		
 L0: Randomize()
-		Nb = Int((((30 * Rnd()) + 1)))
+		Nb = Int((30 * Rnd()) + 1)
 		
 		' No word is listed for 22, so that draw is redone. Keeping it would leave motchoisi
 		' holding the previous game's word, or an empty one. 29 words remain possible.
@@ -374,7 +374,7 @@ L0: Randomize()
 		Check7.Visible = False
 		
 L0: Randomize()
-		Nb = Int((((30 * Rnd()) + 1)))
+		Nb = Int((30 * Rnd()) + 1)
 		
 		' As in the miscellaneous theme, 22 has no word and is redrawn.
 		If Nb > 30 Or Nb = 22 Then GoTo L0
@@ -488,7 +488,7 @@ L0: Randomize()
 		Check7.Visible = False
 		
 L0: Randomize()
-		Nb = Int((((33 * Rnd()) + 1)))
+		Nb = Int((33 * Rnd()) + 1)
 		
 		' 22 has no word and is redrawn, leaving 32 countries.
 		If Nb > 33 Or Nb = 22 Then GoTo L0
