@@ -524,16 +524,16 @@ Partial Friend Class Pendu
 		Check6.Visible = False
 		Check7.Visible = False
 		
-104:    
+depart:
 		' Randomize seeds Rnd from the system timer. Without it, each run would draw the same
 		' sequence of words.
 		Randomize()
 		' Rnd returns a value from 0 up to but not including 1, so Nb falls in 1 to 25. Each value
 		' selects one word below. Adding a word means changing 25 here, in the guard and in the
 		' list together.
-		Nb = CShort(Int((25 * Rnd()) + 1))
+		Nb = Int((25 * Rnd()) + 1)
 		If Nb > 25 Then
-			GoTo 104
+			GoTo depart
 		End If
 		
 		If Nb = 1 Then
