@@ -156,35 +156,35 @@ suite:
         End If
         Label2.Text = Str$(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -258,35 +258,35 @@ suite:
         End If
         Label2.Text = Str$(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -360,35 +360,35 @@ suite:
         End If
         Label2.Text = Str$(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
             msge = " joker !"
         End If

@@ -45,38 +45,38 @@ Partial Class Pendu
         ' The picture index is 7 minus the jokers left: 7 jokers shows 0.bmp, 3 shows 4.bmp and 0
         ' shows 7.bmp. Outside 0 to 7 no branch matches, and msge keeps its previous value.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             ' Image.FromFile resolves the file name against the current working directory and
             ' throws if the file is not there.
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
         ' The singular " joker !" is used for both 1 and 0, and the plural for every other count.
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -191,35 +191,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -319,35 +319,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -447,35 +447,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -575,35 +575,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -703,35 +703,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -831,35 +831,35 @@ Partial Class Pendu
         Label2.Text = Str(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If

@@ -29,46 +29,45 @@ Partial Class Pendu
         ' Str reserves a leading space for the sign of a positive number, so 5 is shown as " 5".
         Label2.Text = Str(nbe)
 
-        ' nbe is compared with digit strings through implicit conversion. The picture index is 7 -
-        ' nbe: 7 jokers show 0.bmp, 4 show 3.bmp and 0 show 7.bmp. The files are loaded from a
-        ' relative path, resolved against the current working directory, and Image.FromFile throws
-        ' if one is missing.
+        ' The picture index is 7 - nbe: 7 jokers show 0.bmp, 4 show 3.bmp and 0 show 7.bmp. The
+        ' files are loaded from a relative path, resolved against the current working directory,
+        ' and Image.FromFile throws if one is missing.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
         ' The singular wording is used for 1 and 0 jokers left.
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -157,40 +156,40 @@ Partial Class Pendu
 
         ' Same picture mapping: 5 jokers left show 2.bmp.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -270,40 +269,40 @@ Partial Class Pendu
 
         ' Same mapping of jokers to pictures: 3 jokers left show 4.bmp.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -463,35 +462,35 @@ jointure:
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -567,35 +566,35 @@ jointure:
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -672,35 +671,35 @@ jointure:
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If

@@ -44,49 +44,48 @@ Partial Class Pendu
         ' Str$ puts a leading space before a non-negative number, so 5 shows as " 5".
         Label2.Text = Str$(nbe)
 
-        ' nbe is compared to strings through implicit conversion. The picture index is 7 minus the
-        ' jokers left: 7 gives 0.bmp, 5 gives 2.bmp, 0 gives 7.bmp. A value outside 0 to 7 matches
-        ' no branch and keeps the previous msge.
+        ' The picture index is 7 minus the jokers left: 7 gives 0.bmp, 5 gives 2.bmp, 0 gives
+        ' 7.bmp. A value outside 0 to 7 matches no branch and keeps the previous msge.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             ' The file name is relative to the current working directory; Image.FromFile throws
             ' FileNotFoundException if it is absent.
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             ' Singular wording for 1 and for 0 jokers.
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -351,42 +350,42 @@ Partial Class Pendu
         Label2.Text = Str$(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -502,42 +501,42 @@ Partial Class Pendu
 
         ' Picture index is 7 minus nbe; for example, 3 jokers left gives 4.bmp.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -645,42 +644,42 @@ Partial Class Pendu
         Label2.Text = Str$(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -788,42 +787,42 @@ Partial Class Pendu
         Label2.Text = Str$(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -930,42 +929,42 @@ Partial Class Pendu
         Label2.Text = Str$(nbe)
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If

@@ -33,47 +33,46 @@ Partial Class Pendu
         End If
         ' Str puts a leading space before a non-negative number, so 5 is shown as " 5".
         Label2.Text = Str(nbe)
-        ' nbe is Short, so comparing it with "7" converts the string to a number. The picture
-        ' index is 7 minus nbe: with 4 jokers left, 3.bmp is shown. The files are looked up
-        ' relative to the current directory.
+        ' The picture index is 7 minus nbe: with 4 jokers left, 3.bmp is shown. The files are
+        ' looked up relative to the current directory.
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             ' French takes the singular for 1 and 0, hence " joker !" only in these two branches.
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -164,42 +163,42 @@ Partial Class Pendu
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -279,42 +278,42 @@ Partial Class Pendu
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If
@@ -394,42 +393,42 @@ Partial Class Pendu
         End If
         Label2.Text = Str(nbe)
         Ecran.Image.Dispose()
-        If nbe = "7" Then
+        If nbe = 7 Then
             Ecran.Image = Image.FromFile("0.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "6" Then
+        If nbe = 6 Then
             Ecran.Image = Image.FromFile("1.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "5" Then
+        If nbe = 5 Then
             Ecran.Image = Image.FromFile("2.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "4" Then
+        If nbe = 4 Then
             Ecran.Image = Image.FromFile("3.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "3" Then
+        If nbe = 3 Then
             Ecran.Image = Image.FromFile("4.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "2" Then
+        If nbe = 2 Then
             Ecran.Image = Image.FromFile("5.bmp")
             msge = " jokers !"
         End If
 
-        If nbe = "1" Then
+        If nbe = 1 Then
             Ecran.Image = Image.FromFile("6.bmp")
             msge = " joker !"
         End If
 
-        If nbe = "0" Then
+        If nbe = 0 Then
             Ecran.Image = Image.FromFile("7.bmp")
             msge = " joker !"
         End If

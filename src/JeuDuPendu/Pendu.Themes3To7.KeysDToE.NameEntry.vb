@@ -455,15 +455,15 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
         'Affichage à l'écran de l'image présentant un pendu avec la tête de moins en moins complèrte...:
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
-        If nbe = "6" Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
-        If nbe = "5" Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
-        If nbe = "4" Then Ecran.Image = Image.FromFile("3.bmp") : msge = " jokers !"
-        If nbe = "3" Then Ecran.Image = Image.FromFile("4.bmp") : msge = " jokers !"
-        If nbe = "2" Then Ecran.Image = Image.FromFile("5.bmp") : msge = " jokers !"
+        If nbe = 7 Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
+        If nbe = 6 Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
+        If nbe = 5 Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
+        If nbe = 4 Then Ecran.Image = Image.FromFile("3.bmp") : msge = " jokers !"
+        If nbe = 3 Then Ecran.Image = Image.FromFile("4.bmp") : msge = " jokers !"
+        If nbe = 2 Then Ecran.Image = Image.FromFile("5.bmp") : msge = " jokers !"
         ' This uses the singular form for 1 and 0.
-        If nbe = "1" Then Ecran.Image = Image.FromFile("6.bmp") : msge = " joker !"
-        If nbe = "0" Then Ecran.Image = Image.FromFile("7.bmp") : msge = " joker !"
+        If nbe = 1 Then Ecran.Image = Image.FromFile("6.bmp") : msge = " joker !"
+        If nbe = 0 Then Ecran.Image = Image.FromFile("7.bmp") : msge = " joker !"
 
         Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 
@@ -558,14 +558,14 @@ L0:     Randomize() : Nb = Int(33 * Rnd() + 1) : If Nb > 33 Or Nb = 22 Then GoTo
         'Affichage à l'écran de l'image présentant un pendu avec la tête de moins en moins complèrte...:
 
         Ecran.Image.Dispose()
-        If nbe = "7" Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
-        If nbe = "6" Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
-        If nbe = "5" Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
-        If nbe = "4" Then Ecran.Image = Image.FromFile("3.bmp") : msge = " jokers !"
-        If nbe = "3" Then Ecran.Image = Image.FromFile("4.bmp") : msge = " jokers !"
-        If nbe = "2" Then Ecran.Image = Image.FromFile("5.bmp") : msge = " jokers !"
-        If nbe = "1" Then Ecran.Image = Image.FromFile("6.bmp") : msge = " joker !"
-        If nbe = "0" Then Ecran.Image = Image.FromFile("7.bmp") : msge = " joker !"
+        If nbe = 7 Then Ecran.Image = Image.FromFile("0.bmp") : msge = " jokers !"
+        If nbe = 6 Then Ecran.Image = Image.FromFile("1.bmp") : msge = " jokers !"
+        If nbe = 5 Then Ecran.Image = Image.FromFile("2.bmp") : msge = " jokers !"
+        If nbe = 4 Then Ecran.Image = Image.FromFile("3.bmp") : msge = " jokers !"
+        If nbe = 3 Then Ecran.Image = Image.FromFile("4.bmp") : msge = " jokers !"
+        If nbe = 2 Then Ecran.Image = Image.FromFile("5.bmp") : msge = " jokers !"
+        If nbe = 1 Then Ecran.Image = Image.FromFile("6.bmp") : msge = " joker !"
+        If nbe = 0 Then Ecran.Image = Image.FromFile("7.bmp") : msge = " joker !"
 
         Consignes.Text = joueur & ", " & vbNewLine & " il ne te reste plus que " & Str(nbe) & msge
 

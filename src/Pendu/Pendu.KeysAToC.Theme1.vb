@@ -175,45 +175,43 @@ Partial Friend Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		
-		' nbe is a Short, compared here with a string literal. VB converts the string to a number,
-		' so this behaves like the numeric tests in A_Click.
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -294,42 +292,42 @@ Partial Friend Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -410,42 +408,42 @@ Partial Friend Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If

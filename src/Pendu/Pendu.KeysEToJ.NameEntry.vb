@@ -29,36 +29,36 @@ Partial Class Pendu
 		' The picture number is 7 minus the jokers left: with 5 left, 2.bmp is shown. The files
 		' are loaded by relative path, so a missing file throws here.
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		' The singular wording is used for both 1 and 0 jokers.
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -194,35 +194,35 @@ Partial Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -297,35 +297,35 @@ Partial Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -400,35 +400,35 @@ Partial Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -503,35 +503,35 @@ Partial Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -606,35 +606,35 @@ Partial Class Pendu
 		End If
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If

@@ -132,47 +132,46 @@ Suite:
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		
-		' nbe is a Short compared with a String, which relies on implicit conversion. The picture
-		' index is 7 minus nbe, so 4 jokers left shows "3.bmp". FromFile resolves the name against
-		' the current directory and throws if the file is missing.
+		' The picture index is 7 minus nbe, so 4 jokers left shows "3.bmp". FromFile resolves the
+		' name against the current directory and throws if the file is missing.
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
 		' At 1 and 0 the message uses the singular "joker".
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -266,42 +265,42 @@ Suite:
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -381,42 +380,42 @@ Suite:
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -496,42 +495,42 @@ Suite:
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -611,42 +610,42 @@ Suite:
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If

@@ -34,46 +34,45 @@ Partial Class Pendu
 		' Str puts a leading space before a non-negative number, so 5 is shown as " 5".
 		Label2.Text = Str(nbe)
 		
-		' The Short is compared numerically with the string literal. The picture number is 7 -
-		' nbe, so 5 jokers left shows "2.bmp" and 0 left shows "7.bmp".
+		' The picture number is 7 - nbe, so 5 jokers left shows "2.bmp" and 0 left shows "7.bmp".
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
 		' 1 and 0 take the singular " joker !". Every other count takes the plural.
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -163,42 +162,42 @@ Partial Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -281,42 +280,42 @@ Partial Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -399,42 +398,42 @@ Partial Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -651,42 +650,42 @@ Partial Class Pendu
 		Label2.Text = Str(nbe)
 		
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("6.bmp")
 			msge = " joker !"
 		End If
 		
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Bitmap.FromFile("7.bmp")
 			msge = " joker !"
 		End If

@@ -29,38 +29,38 @@ Partial Class Pendu
 		' index is 7 minus nbe, so nbe 5 loads "2.bmp". Outside 0 to 7 no branch matches, and msge
 		' keeps its previous value.
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			' Image.FromFile resolves the name against the working directory and throws if the
 			' file is missing.
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			' The singular form is used for 1 and for 0.
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -147,35 +147,35 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -249,35 +249,35 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -351,35 +351,35 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -453,35 +453,35 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
@@ -556,35 +556,35 @@ Partial Class Pendu
 		If bc = 0 Then nbe = nbe - 1
 		Label2.Text = Str(nbe)
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If

@@ -658,36 +658,36 @@ L0: Randomize()
 		' The picture number is 7 minus nbe: with 5 jokers left, "2.bmp" is shown. The file names
 		' are relative to the current directory, and FromFile throws if a file is missing.
 		Ecran.Image.Dispose()
-		If nbe = "7" Then
+		If nbe = 7 Then
 			Ecran.Image = System.Drawing.Image.FromFile("0.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "6" Then
+		If nbe = 6 Then
 			Ecran.Image = System.Drawing.Image.FromFile("1.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "5" Then
+		If nbe = 5 Then
 			Ecran.Image = System.Drawing.Image.FromFile("2.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "4" Then
+		If nbe = 4 Then
 			Ecran.Image = System.Drawing.Image.FromFile("3.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "3" Then
+		If nbe = 3 Then
 			Ecran.Image = System.Drawing.Image.FromFile("4.bmp")
 			msge = " jokers !"
 		End If
-		If nbe = "2" Then
+		If nbe = 2 Then
 			Ecran.Image = System.Drawing.Image.FromFile("5.bmp")
 			msge = " jokers !"
 		End If
 		' The singular wording is used for 1 and 0 jokers.
-		If nbe = "1" Then
+		If nbe = 1 Then
 			Ecran.Image = System.Drawing.Image.FromFile("6.bmp")
 			msge = " joker !"
 		End If
-		If nbe = "0" Then
+		If nbe = 0 Then
 			Ecran.Image = System.Drawing.Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
