@@ -78,7 +78,7 @@ Partial Class Pendu
 		End If
 		
 		
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		' The win test comes first, so a finished word is always reported as a win.
 		If motvide = motchoisi Then
@@ -86,7 +86,7 @@ Partial Class Pendu
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
 			' The applause keeps looping until a later PlaySound call stops it.
 			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
@@ -95,7 +95,7 @@ Partial Class Pendu
 		ElseIf nbe = 0 Then 
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			' On a loss the full word replaces the partly revealed one.
 			aff.Text = motchoisi
@@ -203,14 +203,14 @@ Partial Class Pendu
 		End If
 		
 		
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
 			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
 			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
@@ -218,7 +218,7 @@ Partial Class Pendu
 		ElseIf nbe = 0 Then 
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
 			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -321,14 +321,14 @@ Partial Class Pendu
 		End If
 		
 		
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
 			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
 			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
@@ -336,7 +336,7 @@ Partial Class Pendu
 		ElseIf nbe = 0 Then 
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
 			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -439,14 +439,14 @@ Partial Class Pendu
 		End If
 		
 		
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
 			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
 			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
@@ -454,7 +454,7 @@ Partial Class Pendu
 		ElseIf nbe = 0 Then 
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
 			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -691,14 +691,14 @@ Partial Class Pendu
 		End If
 		
 		
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
 		
 		If motvide = motchoisi Then
 			Ecran.Image.Dispose()
 			Ecran.Image = System.Drawing.Bitmap.FromFile("victoire.bmp")
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
 			Label3.Text = "Jeu terminé !"
 			PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
 			SuccesFinal.Visible = True
@@ -706,7 +706,7 @@ Partial Class Pendu
 		ElseIf nbe = 0 Then 
 			SF.Visible = True
 			Label5.Visible = True
-			Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+			Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
 			Label3.Text = "Jeu terminé !"
 			aff.Text = motchoisi
 			PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)

@@ -65,7 +65,7 @@ Partial Class Pendu
 			msge = " joker !"
 		End If
 		' This text is replaced below whenever the round ends.
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         ' The win test comes before the loss test. A winning guess is always a hit, so nbe is
         ' unchanged and cannot just have reached 0.
         If motvide = motchoisi Then
@@ -73,7 +73,7 @@ Partial Class Pendu
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             ' Bravo.wav keeps repeating until another PlaySound call replaces it.
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
@@ -85,7 +85,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 ' Echec.wav plays once without blocking.
@@ -179,13 +179,13 @@ Partial Class Pendu
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
             Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
@@ -194,7 +194,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -281,13 +281,13 @@ Partial Class Pendu
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
             Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
@@ -296,7 +296,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -383,13 +383,13 @@ Partial Class Pendu
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
             Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
@@ -398,7 +398,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -485,13 +485,13 @@ Partial Class Pendu
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
             Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
@@ -500,7 +500,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
@@ -588,13 +588,13 @@ Partial Class Pendu
 			Ecran.Image = Image.FromFile("7.bmp")
 			msge = " joker !"
 		End If
-		Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & " il ne te reste plus que " & Str(nbe) & msge
+		Consignes.Text = joueur & ", " & vbCrLf & " il ne te reste plus que " & Str(nbe) & msge
         If motvide = motchoisi Then
             Ecran.Image.Dispose()
             Ecran.Image = Image.FromFile("victoire.bmp")
             SF.Visible = True
             Label5.Visible = True
-            Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as gagné, félicitations !"
+            Consignes.Text = joueur & ", " & vbCrLf & "tu as gagné, félicitations !"
             Label3.Text = "Jeu terminé !"
             Call PlaySound("Bravo.wav", 0, SND_FILENAME Or SND_LOOP Or SND_ASYNC)
             SuccesFinal.Visible = True
@@ -603,7 +603,7 @@ Partial Class Pendu
             If nbe = 0 Then
                 SF.Visible = True
                 Label5.Visible = True
-                Consignes.Text = joueur & ", " & Chr(13) & Chr(10) & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
+                Consignes.Text = joueur & ", " & vbCrLf & "tu as utilisé tous tes jokers et tu as malheureusement perdu !"
                 Label3.Text = "Jeu terminé !"
                 aff.Text = motchoisi
                 Call PlaySound("Echec.wav", 0, SND_FILENAME Or SND_ASYNC)
