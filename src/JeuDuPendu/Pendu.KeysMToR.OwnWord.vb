@@ -369,13 +369,13 @@ Partial Class Pendu
         Perso.Visible = False
         op.Visible = False
         If motchoisi = "" Then
-jointure:
+alea:
             ' Randomize reseeds from the system timer so the fallback phrase varies between runs.
             Randomize()
             ' Rnd returns values in [0, 1), so Nb lies in 1..8. For example, Rnd 0.999 gives
             ' Int(8.992) = 8.
             Nb = Int(8 * Rnd() + 1)
-            If Nb > 8 Then GoTo jointure
+            If Nb > 8 Then GoTo alea
             If Nb = 1 Then motchoisi = "OUPS"
             If Nb = 2 Then motchoisi = "ERREUR DE FRAPPE"
             If Nb = 3 Then motchoisi = "TU N'AS ECRIT AUCUN MOT"
